@@ -28,7 +28,7 @@ Module modMain
         cs.Password = modCommon1.IniFile_Read(ini_path, "DATABASE", "Password")
         cs.Database = modCommon1.IniFile_Read(ini_path, "DATABASE", "Database")
         cs.CharacterSet = "utf8mb4"
-        cs.SslMode = MySqlSslMode.None
+        cs.SslMode = MySqlSslMode.Disabled
         modCommon.myCon = New MySqlConnection(cs.ConnectionString)
         modCommon.myCon.Open()
         modCommon.WSREC.DBDir = cs.Database
