@@ -1,7 +1,7 @@
 Public Class PageSetupTests
 
     Private ReadOnly folder As String = NewBasePath()
-    Private ReadOnly iniFile As String = modCommon1.BasePath & "\SuClient.ini"
+    Private ReadOnly iniFile As String = folder & "\SuClient.ini"
 
     Public Sub New()
         modCommon1.progName = "YongsuPageSetup"

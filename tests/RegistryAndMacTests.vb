@@ -5,11 +5,11 @@ Public Class RegistryAndMacTests
 
     <Fact>
     Public Sub PutRegistryWritesAValueThatGetRegistryFinds()
-        Dim subKey As String = "Software\draroNiaTests\" & Guid.NewGuid().ToString("N")
+        Dim subKey As String = "Software\draroNiaTests"
         modCommon1.putRegistry(modCommon1.HKEY_CURRENT_USER, subKey, "체크", "5", modCommon1.REG_DWORD)
         Assert.Equal(0L, modCommon1.getRegistry(modCommon1.HKEY_CURRENT_USER, subKey, "체크"))
-        Assert.NotEqual(0L, modCommon1.getRegistry(modCommon1.HKEY_CURRENT_USER, subKey, "없음"))
-        Assert.NotEqual(0L, modCommon1.getRegistry(modCommon1.HKEY_CURRENT_USER, subKey & "\없음", "체크"))
+        Assert.NotEqual(0L, modCommon1.getRegistry(modCommon1.HKEY_CURRENT_USER, subKey, Guid.NewGuid().ToString()))
+        Assert.NotEqual(0L, modCommon1.getRegistry(modCommon1.HKEY_CURRENT_USER, subKey & "\" & Guid.NewGuid().ToString(), "체크"))
     End Sub
 
     <Fact>

@@ -210,12 +210,7 @@ Namespace DevComponents.DotNetBar.Metro.ColorTables
 
     Public Class MetroColorGeneratorParameters
         Public Sub New(canvasColor As Color, baseColor As Color)
-            Me.CanvasColor = canvasColor
-            Me.BaseColor = baseColor
         End Sub
-
-        Public Property CanvasColor As Color
-        Public Property BaseColor As Color
     End Class
 
 End Namespace

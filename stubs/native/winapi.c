@@ -238,6 +238,7 @@ static int key_exists(lines_t *store, const char *name)
 {
     if (!strchr(name, '\\')) return 1; /* a root */
     size_t n = strlen(name);
+    /* A line of the key itself, of one of its values ('\t') or of a key below it ('\\'). */
     for (int i = 0; i < store->count; i++)
         if (strncasecmp(store->items[i], name, n) == 0 && strchr("\t\\", store->items[i][n])) return 1;
     return 0;
@@ -286,8 +287,7 @@ long RegCloseKey(long hkey)
 static int find_value(lines_t *store, const char *key, const char *value)
 {
     for (int i = 0; i < store->count; i++)
-        if (field_is(store->items[i], 0, key) && strchr(store->items[i], '\t') &&
-            field_is(store->items[i], 1, value ? value : "")) return i;
+        if (field_is(store->items[i], 0, key) && field_is(store->items[i], 1, value ? value : "")) return i;
     return -1;
 }
 
