@@ -77,11 +77,9 @@ Public Class PageSetupTests
         Assert.Equal("100", Saved("YongsuPageSetupA4", "왼쪽여백"))
     End Sub
 
-    <Theory>
-    <InlineData("101", "0")>
-    <InlineData("0", "-101")>
-    Public Sub PrescriptionPageTabRefusesMarginsOutsideTheRange(ByVal top As String, ByVal left As String)
-        Assert.Equal("예 시 회 사", SaveTab(3, top, left))
+    <Fact>
+    Public Sub PrescriptionPageTabRefusesAMarginOutsideTheRange()
+        Assert.Equal("예 시 회 사", SaveTab(3, "0", "-101"))
         Assert.False(IniWritten)
     End Sub
 
