@@ -130,8 +130,9 @@ static int section_end(lines_t *l, int start)
     int i = start + 1;
     for (; i < l->count; i++) {
         char *name = section_of(l->items[i]);
+        int header = name != NULL;
         free(name);
-        if (name) break;
+        if (header) break;
     }
     return i;
 }
