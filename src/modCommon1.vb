@@ -31,9 +31,9 @@ Module modCommon1
     Private Declare Function RegCreateKey Lib "advapi32.dll" Alias "RegCreateKeyA" (ByVal hKey As Long, <MarshalAs(UnmanagedType.LPStr)> ByVal lpSubKey As String, ByRef phkResult As Long) As Long
     Private Declare Function RegOpenKey Lib "advapi32.dll" Alias "RegOpenKeyA" (ByVal hKey As Long, <MarshalAs(UnmanagedType.LPStr)> ByVal lpSubKey As String, ByRef phkResult As Long) As Long
     Private Declare Function RegSetValueExString Lib "advapi32.dll" Alias "RegSetValueExA" (ByVal hKey As Long, ByVal lpValueName As String, ByVal Reserved As Long, ByVal dwType As Long, ByVal lpValue As String, ByVal cbData As Long) As Long
-    Private Declare Function RegSetValueEx Lib "advapi32.dll" Alias "RegSetValueExA" (ByVal hKey As Long, <MarshalAs(UnmanagedType.LPStr)> ByVal lpValueName As String, ByVal Reserved As Long, ByVal dwType As Long, <MarshalAs(UnmanagedType.LPStr)> ByVal lpData As String, ByVal cbData As Long) As Long
+    Private Declare Function RegSetValueEx Lib "advapi32.dll" Alias "RegSetValueExA" (ByVal hKey As Long, <MarshalAs(UnmanagedType.LPStr)> ByVal lpValueName As String, ByVal Reserved As Long, ByVal dwType As Long, ByRef lpData As Integer, ByVal cbData As Long) As Long
     Private Declare Function RegDeleteKey Lib "advapi32.dll" Alias "RegDeleteKeyA" (ByVal hKey As Long, ByVal lpSubKey As String) As Long
-    Private Declare Function RegOpenKeyEx Lib "advapi32" Alias "RegOpenKeyExA" (ByVal hKey As Long, ByVal lpSubKey As String, ByVal ulOptions As Long, ByVal samDesired As Long, ByVal phkResult As Long) As Long
+    Private Declare Function RegOpenKeyEx Lib "advapi32" Alias "RegOpenKeyExA" (ByVal hKey As Long, ByVal lpSubKey As String, ByVal ulOptions As Long, ByVal samDesired As Long, ByRef phkResult As Long) As Long
     Private Declare Function RegDeleteValue Lib "advapi32.dll" Alias "RegDeleteValueA" (ByVal hKey As Long, ByVal lpValueName As String) As Long
 
     'ini File의 해당 부분을 읽는다.
@@ -67,7 +67,7 @@ Module modCommon1
         WritePrivateProfileString(section, key, value, iniFile)
     End Sub
 
-    Public Sub PrintSettingRead(ByVal Prt As Object, ByVal tappPath As String, ByVal Cnt1 As String, ByVal Cnt2 As String)
+    Public Sub PrintSettingRead(ByVal Prt As Object, ByVal tappPath As String, ByRef Cnt1 As String, ByRef Cnt2 As String)
         '### Printer의 기본값을 A4용지로 설정한다.
         Prt.ScaleLeft = 0 '<- 사용하는 프린터드라이버에 따라서 길.
         Prt.ScaleTop = 0
@@ -116,7 +116,7 @@ Module modCommon1
 
         lDataBufferSize = 0 '
         ' A null data buffer with size 0 only probes for the value, so nothing is read.
-        lRetVal = RegQueryValueEx(hKey, keyAttr, 0&, 0&, 0, lDataBufferSize)
+        lRetVal = RegQueryValueEx(hKey, keyAttr, 0&, 0&, Nothing, lDataBufferSize)
         queryRegistry = lRetVal
     End Function
 
@@ -128,8 +128,8 @@ Module modCommon1
         lHandle = 0 '
         ' RegCreateKey opens the key if it exists and creates it otherwise.
         Call RegCreateKey(hKey, subKey, lHandle)
-        ' Always writes REG_DWORD (4) with 4 bytes; keyVal must parse as a number or CLng throws.
-        Call RegSetValueEx(lHandle, keyAttr, 0&, 4&, CLng(keyVal), 4)
+        ' Always writes REG_DWORD (4): the number's 4 bytes; keyVal must parse as a number or CInt throws.
+        Call RegSetValueEx(lHandle, keyAttr, 0&, 4&, CInt(keyVal), 4)
         Call RegCloseKey(lHandle)
     End Sub
 

@@ -21,8 +21,8 @@ Module modCommonNew
         ' was set to the bytes written.
         Dim ret As Integer = 1
         Dim sMacAddr As String = String.Empty
-        ' A malformed IP makes IPAddress.Parse throw; the exception is swallowed and
-        ' sRemoteMacAddress keeps its incoming value.
+        ' A malformed IP makes IPAddress.Parse throw; the exception is swallowed,
+        ' sRemoteMacAddress keeps its incoming value and False is returned.
         Try
             Dim DestAddr As UInt32
             Dim ipInfo As System.Net.IPAddress = Net.IPAddress.Parse(sRemoteIP)
@@ -31,27 +31,26 @@ Module modCommonNew
             Dim MacAddr As Byte() = New Byte(6) {}
             Dim Len As Integer = MacAddr.Length
             ret = modCommonNew.SendARP(DestAddr, 0, MacAddr, Len)
-            ' Every buffer byte is formatted as hyphen-separated hex pairs, for example
-            ' "00-1A-2B-3C-4D-5E-00" for 7 bytes.
-            sRemoteMacAddress = BitConverter.ToString(MacAddr, 0, MacAddr.Length)
+            ' The Len bytes found are formatted as hyphen-separated hex pairs, for example
+            ' "00-1A-2B-3C-4D-5E"; a failed lookup leaves sRemoteMacAddress as it was.
+            If ret = NO_ERROR Then sRemoteMacAddress = BitConverter.ToString(MacAddr, 0, Len)
         Catch ex As Exception
         End Try
 
-        Return True
+        Return ret = NO_ERROR
 
     End Function
 
     Function getRemoteMacAddressFromName(ByVal computerName As String, ByVal APPPATH As String) As String
-        Dim ni As System.Net.NetworkInformation.NetworkInterface
-        Dim mac As System.Net.NetworkInformation.PhysicalAddress
+        Dim ip As System.Net.IPAddress
+        Dim mac As String = ""
 
-        ' Takes the first interface of the local machine; this throws if no network interface
-        ' exists.
-        ni = System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()(0)
-        mac = ni.GetPhysicalAddress()
-        ' PhysicalAddress.ToString gives uppercase hex with no separators, for example
-        ' "001A2B3C4D5E".
-        getRemoteMacAddressFromName = mac.ToString
+        ' Asks ARP for the first IPv4 address the name resolves to; this throws if the name has
+        ' none, and gives "" if the lookup fails.
+        ip = Dns.GetHostAddresses(computerName).First(Function(a) a.AddressFamily = Sockets.AddressFamily.InterNetwork)
+        getRemoteMacAddress(ip.ToString(), mac)
+        ' Uppercase hex with no separators, for example "001A2B3C4D5E".
+        getRemoteMacAddressFromName = mac.Replace("-", "")
     End Function
 
     '- 만약, Shell하고 다른 매체로의 출력이 커서 크리티컬한 문제가 발생할 시,  
@@ -116,6 +115,7 @@ Module modCommonNew
                 Position = (Position + SizeRead)
                 FileSize = (FileSize - SizeRead)
             Loop
+            fStream.Close()
             FileSize = sb.Length
             FileToRecord = System.Text.Encoding.Default.GetString(sb)
         Catch ex As Exception
@@ -123,7 +123,7 @@ Module modCommonNew
         End Try
     End Function
 
-    Public Sub PrintSettingRead(ByVal Prt As Object, ByVal tappPath As String, ByVal Cnt1 As String, ByVal Cnt2 As String)
+    Public Sub PrintSettingRead(ByVal Prt As Object, ByVal tappPath As String, ByRef Cnt1 As String, ByRef Cnt2 As String)
         'Printer의 기본값을 A4용지로 설정한다.
         Prt.ScaleLeft = 0 '<- 사용하는 프린터드라이버에 따라서 길.
         Prt.ScaleTop = 0

@@ -103,11 +103,13 @@ Public Class PageSetupTests
     End Class
 
     <Fact>
-    Public Sub PrintSettingReadTakesTheMarginsThePageTabSaved()
+    Public Sub PrintSettingReadTakesTheCountsAndMarginsThePageTabSaved()
         SaveTab(0, "140", "100", "12", "15")
         Dim common As New PrinterScale, commonNew As New PrinterScale
-        modCommon1.PrintSettingRead(common, folder, "", "")
-        modCommonNew.PrintSettingRead(commonNew, folder, "", "")
+        Dim cols As String = "", rows As String = "", colsNew As String = "", rowsNew As String = ""
+        modCommon1.PrintSettingRead(common, folder, cols, rows)
+        modCommonNew.PrintSettingRead(commonNew, folder, colsNew, rowsNew)
+        Assert.Equal({"140", "100", "140", "100"}, {cols, rows, colsNew, rowsNew})
         For Each prt As PrinterScale In {common, commonNew}
             Assert.Equal(-15.0, prt.ScaleLeft)
             Assert.Equal(-12.0, prt.ScaleTop)

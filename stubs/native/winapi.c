@@ -16,6 +16,7 @@
 
 #define ERROR_FILE_NOT_FOUND 2
 #define ERROR_INVALID_HANDLE 6
+#define ERROR_INVALID_PARAMETER 87
 #define ERROR_BAD_NET_NAME 67
 #define ERROR_BUFFER_OVERFLOW 111
 #define ERROR_MORE_DATA 234
@@ -297,6 +298,7 @@ long RegQueryValueExA(long hkey, const char *value, unsigned int *reserved, unsi
 {
     const char *key = key_name(hkey);
     if (!key) return ERROR_INVALID_HANDLE;
+    if (data && !size) return ERROR_INVALID_PARAMETER; /* a data buffer needs its size */
     lines_t store = read_lines(store_path());
     int at = find_value(&store, key, value);
     long rc = at < 0 ? ERROR_FILE_NOT_FOUND : 0;
