@@ -45,11 +45,11 @@ Public Class frmPageSetup
     Private Sub PageSave()
         ' Val gives 0 for empty or non-numeric text, so such input fails this range.
         If Val(txtRow.Text) < 132 Or Val(txtRow.Text) > 144 Then
-            MsgBox("가로칸수는 132 ~ 144 사이값으로 입력하세요!", 64, "예 시 회 사")
+            MsgBox("가로칸수는 132 ~ 144 사이값으로 입력하세요!", MsgBoxStyle.Information, "예 시 회 사")
             Exit Sub
         End If
         If Val(txtCol.Text) < 92 Or Val(txtCol.Text) > 104 Then
-            MsgBox("세로칸수는 92 ~ 104 사이값으로 입력하세요!", 64, "예 시 회 사")
+            MsgBox("세로칸수는 92 ~ 104 사이값으로 입력하세요!", MsgBoxStyle.Information, "예 시 회 사")
             Exit Sub
         End If
 
@@ -66,7 +66,7 @@ Public Class frmPageSetup
         ' Val reads empty or non-numeric text as 0, which passes this range, so the raw text is
         ' written.
         If Val(txtCbTop.Text) < -100 Or Val(txtCbTop.Text) > 100 Or Val(txtCbLeft.Text) < -100 Or Val(txtCbLeft.Text) > 100 Then
-            MsgBox("여백은 -100 ~ 100 사이값으로 입력하세요!", 64, "예 시 회 사")
+            MsgBox("여백은 -100 ~ 100 사이값으로 입력하세요!", MsgBoxStyle.Information, "예 시 회 사")
             Exit Sub
         End If
 

@@ -128,8 +128,8 @@ Module modCommon1
         lHandle = 0 '
         ' RegCreateKey opens the key if it exists and creates it otherwise.
         Call RegCreateKey(hKey, subKey, lHandle)
-        ' Always writes REG_DWORD (4): the number's 4 bytes; keyVal must parse as a number or CInt throws.
-        Call RegSetValueEx(lHandle, keyAttr, 0&, 4&, CInt(keyVal), 4)
+        ' Always writes REG_DWORD: the number's 4 bytes; keyVal must parse as a number or CInt throws.
+        Call RegSetValueEx(lHandle, keyAttr, 0&, REG_DWORD, CInt(keyVal), 4)
         Call RegCloseKey(lHandle)
     End Sub
 
