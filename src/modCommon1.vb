@@ -76,10 +76,8 @@ Module modCommon1
         Prt.ScaleWidth = 210 'A4폭
 
         'App.Path  삭제, 전역변수로 변환
-        Dim vNowDir As String
         Dim vFile As String
-        vNowDir = tappPath
-        vFile = vNowDir & "\SuClient.ini"
+        vFile = tappPath & "\SuClient.ini"
 
         Cnt1 = CStr(Val(modCommon1.IniFile_Read(vFile, "YongsuPageSetup", "가로칸수")))
         Cnt2 = CStr(Val(modCommon1.IniFile_Read(vFile, "YongsuPageSetup", "세로칸수")))
@@ -111,20 +109,16 @@ Module modCommon1
     End Function
 
     Public Function queryRegistry(ByVal hKey As Long, ByVal keyAttr As String) As Long
-        Dim lRetVal As Long '
         Dim lDataBufferSize As Long
 
         lDataBufferSize = 0 '
         ' A null data buffer with size 0 only probes for the value, so nothing is read.
-        lRetVal = RegQueryValueEx(hKey, keyAttr, 0&, 0&, Nothing, lDataBufferSize)
-        queryRegistry = lRetVal
+        queryRegistry = RegQueryValueEx(hKey, keyAttr, 0&, 0&, Nothing, lDataBufferSize)
     End Function
 
     Public Sub putRegistry(ByVal hKey As Long, ByVal subKey As String, ByVal keyAttr As String, ByVal keyVal As String, ByVal lValueType As Long)
         '.............입력
-        Dim lRetVal As Long '
         Dim lHandle As Long '
-        lRetVal = 0 '
         lHandle = 0 '
         ' RegCreateKey opens the key if it exists and creates it otherwise.
         Call RegCreateKey(hKey, subKey, lHandle)

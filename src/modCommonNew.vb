@@ -20,7 +20,6 @@ Module modCommonNew
         ' ret holds the SendARP status, where 0 (NO_ERROR) means the ARP lookup succeeded and Len
         ' was set to the bytes written.
         Dim ret As Integer = 1
-        Dim sMacAddr As String = String.Empty
         ' A malformed IP makes IPAddress.Parse throw; the exception is swallowed,
         ' sRemoteMacAddress keeps its incoming value and False is returned.
         Try
@@ -82,11 +81,7 @@ Module modCommonNew
     End Sub
 
     Private Function textFileRead(ByVal txtFile As String) As String
-        Dim partCmdStr As String
-
-        partCmdStr = FileToRecord(txtFile)
-
-        Return partCmdStr
+        Return FileToRecord(txtFile)
     End Function
 
     Private Function FileToRecord(ByVal txtFile As String) As String
@@ -116,7 +111,6 @@ Module modCommonNew
                 FileSize = (FileSize - SizeRead)
             Loop
             fStream.Close()
-            FileSize = sb.Length
             FileToRecord = System.Text.Encoding.Default.GetString(sb)
         Catch ex As Exception
             FileToRecord = ""
@@ -132,10 +126,8 @@ Module modCommonNew
         Prt.ScaleWidth = 210 'A4폭
 
         'App.Path  삭제, 전역변수로 변환
-        Dim vNowDir As String
         Dim vFile As String
-        vNowDir = tappPath
-        vFile = vNowDir & "\SuClient.ini"
+        vFile = tappPath & "\SuClient.ini"
 
         Cnt1 = CStr(Val(modCommon1.IniFile_Read(vFile, "YongsuPageSetup", "가로칸수")))
         Cnt2 = CStr(Val(modCommon1.IniFile_Read(vFile, "YongsuPageSetup", "세로칸수")))
