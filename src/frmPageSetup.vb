@@ -22,24 +22,24 @@ Public Class frmPageSetup
     End Sub
 
     Private Sub ImageSave()
-        Dim strValue As String
-        strValue = BasePath & "\SuClient.ini"
+        Dim ini_path As String
+        ini_path = BasePath & "\SuClient.ini"
 
         ' Same "위" and "왼쪽" keys as BarcodeSave; only the section name keeps the two apart.
-        Call IniFile_Write(strValue, progName & CherbangYangsik, "단위", "1/100 inch")
-        Call IniFile_Write(strValue, progName & CherbangYangsik, "위", txtTop1.Text)
-        Call IniFile_Write(strValue, progName & CherbangYangsik, "왼쪽", txtLeft1.Text)
+        Call IniFile_Write(ini_path, progName & CherbangYangsik, "단위", "1/100 inch")
+        Call IniFile_Write(ini_path, progName & CherbangYangsik, "위", txtTop1.Text)
+        Call IniFile_Write(ini_path, progName & CherbangYangsik, "왼쪽", txtLeft1.Text)
     End Sub
 
     Private Sub BarcodeSave()
-        Dim strValue As String
-        strValue = BasePath & "\SuClient.ini"
+        Dim ini_path As String
+        ini_path = BasePath & "\SuClient.ini"
 
-        Call IniFile_Write(strValue, progName, "단위", "1/100 inch")
-        Call IniFile_Write(strValue, progName, "위", txtBarcodeTop.Text)
-        Call IniFile_Write(strValue, progName, "왼쪽", txtBarcodeLeft.Text)
-        Call IniFile_Write(strValue, progName, "높이", txtBarcodeHeight.Text)
-        Call IniFile_Write(strValue, progName, "넓이", txtBarcodeWidth.Text)
+        Call IniFile_Write(ini_path, progName, "단위", "1/100 inch")
+        Call IniFile_Write(ini_path, progName, "위", txtBarcodeTop.Text)
+        Call IniFile_Write(ini_path, progName, "왼쪽", txtBarcodeLeft.Text)
+        Call IniFile_Write(ini_path, progName, "높이", txtBarcodeHeight.Text)
+        Call IniFile_Write(ini_path, progName, "넓이", txtBarcodeWidth.Text)
     End Sub
 
     Private Sub PageSave()
@@ -53,13 +53,13 @@ Public Class frmPageSetup
             Exit Sub
         End If
 
-        Dim strValue As String
-        strValue = BasePath & "\SuClient.ini"
-        Call IniFile_Write(strValue, progName, "단위", "1/100 inch")
-        Call IniFile_Write(strValue, progName, "가로칸수", txtRow.Text)
-        Call IniFile_Write(strValue, progName, "세로칸수", txtCol.Text)
-        Call IniFile_Write(strValue, progName, "위여백", txtTop.Text)
-        Call IniFile_Write(strValue, progName, "왼쪽여백", txtLeft.Text)
+        Dim ini_path As String
+        ini_path = BasePath & "\SuClient.ini"
+        Call IniFile_Write(ini_path, progName, "단위", "1/100 inch")
+        Call IniFile_Write(ini_path, progName, "가로칸수", txtRow.Text)
+        Call IniFile_Write(ini_path, progName, "세로칸수", txtCol.Text)
+        Call IniFile_Write(ini_path, progName, "위여백", txtTop.Text)
+        Call IniFile_Write(ini_path, progName, "왼쪽여백", txtLeft.Text)
     End Sub
 
     Private Sub CbPageSave()
@@ -70,12 +70,12 @@ Public Class frmPageSetup
             Exit Sub
         End If
 
-        Dim strValue As String
-        strValue = BasePath & "\SuClient.ini"
+        Dim ini_path As String
+        ini_path = BasePath & "\SuClient.ini"
         ' Section differs from PageSave, which writes the same "위여백" and "왼쪽여백" keys.
-        Call IniFile_Write(strValue, progName & CherbangYangsik, "단위", "1/100 inch")
-        Call IniFile_Write(strValue, progName & CherbangYangsik, "위여백", txtCbTop.Text)
-        Call IniFile_Write(strValue, progName & CherbangYangsik, "왼쪽여백", txtCbLeft.Text)
+        Call IniFile_Write(ini_path, progName & CherbangYangsik, "단위", "1/100 inch")
+        Call IniFile_Write(ini_path, progName & CherbangYangsik, "위여백", txtCbTop.Text)
+        Call IniFile_Write(ini_path, progName & CherbangYangsik, "왼쪽여백", txtCbLeft.Text)
     End Sub
 
     Private Sub frmPageSetup_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
